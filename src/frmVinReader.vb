@@ -133,7 +133,7 @@ Public Class frmVinReader
             MsgBox("This is an unregistered evaluation copy. To continue, you must either register it," & vbNewLine & _
                    "purchase it or go back to the demo version. Click OK to continue in demo mode with version 1.1.0.2.")
             Me.Visible = False
-            frmMain.Visible = True
+            frmReg.Visible = True
 
 
         ElseIf Reg = False And reportsCreated < 10 And FormStart = False Then
@@ -356,9 +356,38 @@ Public Class frmVinReader
         VinWithLines = Vin
         VinWithLines = VinWithLines.Insert(1, "_")
         For i As Integer = 2 To Len(Vin) - 1
-            VinWithLines = VinWithLines.Insert(i + (3 * (i - 1)), "_")
+            VinWithLines = VinWithLines.Insert(2 * i - 1, "_")
         Next
     End Function
+    ' Fills the button's template in Word, one placeholder a value, and saves it when SaveRadio is checked.
+    Public Sub MakeDoc(ByVal TypOfVehicle As String, ByVal Year As String, ByVal Make As String, ByVal Name As String, ByVal VehicleType As String, ByVal Model As String, ByVal EngSize As String, ByVal Engine As String, ByVal MPGH As String, ByVal TransmissionType As String, ByVal Cyl As String, ByVal MPGC As String, ByVal ButtonName As String)
+        Select Case LCase(ButtonName)
+            Case "cmdwork"
+                TypeofDoc = "Work Order"
+            Case "cmdsafety"
+                TypeofDoc = "Safety Inspection"
+            Case "cmdcustom1"
+                TypeofDoc = "Custom Report 1"
+            Case "cmdcustom2"
+                TypeofDoc = "Custom Report 2"
+        End Select
+        DateTime = Now
+        Dim Fields(,) As String = {{"[TypeOfVehicle]", TypOfVehicle}, {"[Year]", Year}, {"[Make]", Make}, {"[VIN]", Name}, _
+            {"[VehicleType]", VehicleType}, {"[Model]", Model}, {"[EngineSize]", EngSize}, {"[Engine]", Engine}, _
+            {"[HighwayMPG]", MPGH}, {"[TransmissionType]", TransmissionType}, {"[Cylinders]", Cyl}, {"[CityMPG]", MPGC}, _
+            {"[VinWithLines]", VinWithLines(Name)}, {"[Date]", DateTime.ToShortDateString}}
+
+        oWord = New Word.Application
+        oDoc = oWord.Documents.Open(Application.StartupPath & "\" & TypeofDoc & ".rtf")
+        For i As Integer = 0 To Fields.GetUpperBound(0)
+            oDoc.Content.Find.Execute(FindText:=Fields(i, 0), ReplaceWith:=Fields(i, 1), Replace:=Word.WdReplace.wdReplaceAll)
+        Next
+        If SaveRadio.Checked = True Then
+            oDoc.SaveAs(DirLabel.Text & "\" & Name & " " & TypeofDoc & ".rtf")
+        End If
+        oWord.Visible = True
+        StatusLabel.Text = TypeofDoc & " created."
+    End Sub
 
 
     Private Sub MakePURCHASECODEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -547,7 +576,7 @@ Public Class frmVinReader
     End Sub
 
     Private Sub ShowRegCodeForm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnterCodeItem.Click
-        frmMain.Visible = True
+        frmReg.Visible = True
     End Sub
 
 End Class
