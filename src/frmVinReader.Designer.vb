@@ -161,8 +161,9 @@ Partial Class frmVinReader
         'GoToTemplatesItem
         '
         Me.GoToTemplatesItem.Name = "GoToTemplatesItem"
-        Me.GoToTemplatesItem.Size = New System.Drawing.Size(132, 20)
-        Me.GoToTemplatesItem.Text = "Tooltips/Help Enabled"
+        Me.GoToTemplatesItem.Size = New System.Drawing.Size(81, 20)
+        Me.GoToTemplatesItem.Text = "Templates"
+        Me.GoToTemplatesItem.ToolTipText = "Click here to buy a template or to download a free template"
         Me.GoToTemplatesItem.Visible = False
         '
         'BuyItem
@@ -200,10 +201,9 @@ Partial Class frmVinReader
         '
         Me.TooltipsHelpItem.AutoToolTip = True
         Me.TooltipsHelpItem.Name = "TooltipsHelpItem"
-        Me.TooltipsHelpItem.Size = New System.Drawing.Size(81, 20)
+        Me.TooltipsHelpItem.Size = New System.Drawing.Size(132, 20)
         Me.TooltipsHelpItem.Tag = "2"
-        Me.TooltipsHelpItem.Text = "Templates"
-        Me.TooltipsHelpItem.ToolTipText = "Click here to buy a template or to download a free template"
+        Me.TooltipsHelpItem.Text = "Tooltips/Help Enabled"
         '
         'StatusBar
         '
@@ -291,7 +291,7 @@ Partial Class frmVinReader
         Me.SaveRadio.Name = "SaveRadio"
         Me.SaveRadio.Size = New System.Drawing.Size(75, 17)
         Me.SaveRadio.TabIndex = 20
-        Me.SaveRadio.Text = "Don't Save"
+        Me.SaveRadio.Text = "Save to Directory"
         Me.HelpToolTip.SetToolTip(Me.SaveRadio, resources.GetString("rdoSave.ToolTip"))
         Me.SaveRadio.UseVisualStyleBackColor = True
         '
@@ -367,7 +367,7 @@ Partial Class frmVinReader
         Me.NoSaveRadio.Size = New System.Drawing.Size(112, 17)
         Me.NoSaveRadio.TabIndex = 19
         Me.NoSaveRadio.TabStop = True
-        Me.NoSaveRadio.Text = "Save to Directory"
+        Me.NoSaveRadio.Text = "Don't Save"
         Me.NoSaveRadio.UseVisualStyleBackColor = True
         '
         'ChooseButton

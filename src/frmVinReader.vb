@@ -65,13 +65,13 @@ Public Class frmVinReader
                     Count = 1
                     Select Case Mode
                         Case 1
-                            MakeDoc(TypOfVehicle, Year, Make, Name, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdCustom1")
-                        Case 2
-                            MakeDoc(TypOfVehicle, Year, Make, Name, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdcustom2")
-                        Case 3
-                            MakeDoc(TypOfVehicle, Year, Make, Name, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdSafety")
-                        Case 4
                             MakeDoc(TypOfVehicle, Year, Make, Name, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdWork")
+                        Case 2
+                            MakeDoc(TypOfVehicle, Year, Make, Name, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdSafety")
+                        Case 3
+                            MakeDoc(TypOfVehicle, Year, Make, Name, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdCustom1")
+                        Case 4
+                            MakeDoc(TypOfVehicle, Year, Make, Name, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdcustom2")
                     End Select
 
                 Else
@@ -256,6 +256,7 @@ Public Class frmVinReader
             If MakePURCHASECODEToolStripMenuItemTag = "1" Then
                 TooltipsHelpItem.Text = "Disable Regsitry Purchase Code Tooltips"
                 Me.HelpToolTip.Active = False
+                TooltipsHelpItem.Tag = "1"
             End If
 
             ' Stored as SaveRadio.Checked.ToString at close. Any value other than "True" or
@@ -467,7 +468,6 @@ Public Class frmVinReader
         Com4Item.Checked = False
         Com5Item.Checked = True
         OpenCOMPort(5)
-        SaveSetting(AppName, "COM", "SavePort", "200")
     End Sub
 
     Private Sub BuyOrActivateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
