@@ -360,6 +360,7 @@ Public Class frmVinReader
             VinWithLines = VinWithLines.Insert(2 * i - 1, "_")
         Next
     End Function
+
     ' Fills the button's template in Word, one placeholder a value, and saves it when SaveRadio is checked.
     Public Sub MakeDoc(ByVal TypOfVehicle As String, ByVal Year As String, ByVal Make As String, ByVal Name As String, ByVal VehicleType As String, ByVal Model As String, ByVal EngSize As String, ByVal Engine As String, ByVal MPGH As String, ByVal TransmissionType As String, ByVal Cyl As String, ByVal MPGC As String, ByVal ButtonName As String)
         Select Case LCase(ButtonName)
