@@ -42,7 +42,7 @@ Partial Public Class frmReg
 
     End Sub
 
-    Private Sub LinkLabel1_Click(sender As Object, e As EventArgs) Handles InfoLinkLabel.Click
+    Private Sub LinkLabel1_Click(sender As Object, e As EventArgs)
         Process.Start("https://www.youtube.com/watch?v=u-18yAIP42k")
     End Sub
 

@@ -88,9 +88,9 @@ Public Class frmVinReader
     Public Function ButtonPressed(ByVal ModeNum As Integer) As Integer
 
         ' A VIN must be exactly 17 characters and pass isValid.
-        If isValid(Me.VinTextBox.Text) = True And Len(Me.VinTextBox.Text) = 17 Then
+        If isValid(UCase(Me.VinTextBox.Text)) = True And Len(Me.VinTextBox.Text) = 17 Then
             Me.Mode = ModeNum
-            Me.VinTextBox.Text.ToUpper()
+            Me.VinTextBox.Text = Me.VinTextBox.Text.ToUpper()
 
             vinArrayList.Add(Me.VinTextBox.Text)
             If Not (vinArrayList.Count = 1 Or StatusLabel.Text = "No data retrieved" Or StatusLabel.Text = "Navigating to www.motorcar.com....") AndAlso vinArrayList.Item(vinArrayList.Count - 1) = vinArrayList.Item(vinArrayList.Count - 2) Then
@@ -213,10 +213,11 @@ Public Class frmVinReader
 
     Private Sub DoIT() Handles ComPort.DataReceived
 
-        ' ReadLine blocks until the port's NewLine arrives. Every "P" in the line is removed, not
-        ' only a leading one, before trimming.
+        ' ReadLine blocks until the port's NewLine arrives. A leading "P" is removed before
+        ' trimming. DataReceived runs on a worker thread, so the box is filled on the form's thread.
         codestring = (ComPort.ReadLine)
-        VinTextBox.Text = Trim(Replace(codestring, "P", String.Empty))
+        Dim ScannedVin As String = Trim(System.Text.RegularExpressions.Regex.Replace(codestring, "^P", String.Empty))
+        BeginInvoke(New MethodInvoker(Sub() VinTextBox.Text = ScannedVin))
         codestring = String.Empty
         ' Bytes left after the line are dropped, so one scan fills the box once.
         ComPort.DiscardInBuffer()

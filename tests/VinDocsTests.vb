@@ -66,7 +66,7 @@ Public Class VinDocsTests
 
     <Fact>
     Public Sub ReportButtonLooksUpOnlyAValidVinWithItsFolder()
-        Reader.VinTextBox.Text = LCase(Vin)
+        Reader.VinTextBox.Text = Left(Vin, 16) & "-"
         Reader.WorkButton.PerformClick()
         Assert.Equal("Make sure you entered the correct VIN.", Reader.StatusLabel.Text)
         Reader.VinTextBox.Text = Left(Vin, 16)
@@ -78,9 +78,12 @@ Public Class VinDocsTests
         Reader.Custom1Button.PerformClick()
         Assert.StartsWith("Please enter a directory", Reader.StatusLabel.Text)
 
+        ' A VIN typed in lower case is looked up in upper case.
+        Reader.VinTextBox.Text = LCase(Vin)
         Reader.NoSaveRadio.Checked = True
         Reader.Custom2Button.PerformClick()
         Assert.Equal("Navigating to www.motorcar.com....", Reader.StatusLabel.Text)
+        Assert.Equal(Vin, Reader.VinTextBox.Text)
         Assert.Equal(4, Reader.Mode)
     End Sub
 
