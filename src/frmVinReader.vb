@@ -216,7 +216,7 @@ Public Class frmVinReader
         ' ReadLine blocks until the port's NewLine arrives. A leading "P" is removed before
         ' trimming. DataReceived runs on a worker thread, so the box is filled on the form's thread.
         codestring = (ComPort.ReadLine)
-        Dim ScannedVin As String = Trim(System.Text.RegularExpressions.Regex.Replace(codestring, "^P", String.Empty))
+        Dim ScannedVin As String = Trim(Regex.Replace(codestring, "^P", String.Empty))
         BeginInvoke(New MethodInvoker(Sub() VinTextBox.Text = ScannedVin))
         codestring = String.Empty
         ' Bytes left after the line are dropped, so one scan fills the box once.
