@@ -34,19 +34,19 @@ Partial Public Class frmReg
         End If
     End Sub
 
-    Private Sub Form2_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+    Private Sub frmReg_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
 
     End Sub
 
-    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmReg_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
-    Private Sub LinkLabel1_Click(sender As Object, e As EventArgs)
+    Private Sub InfoLinkLabel_Click(sender As Object, e As EventArgs)
         Process.Start("https://www.youtube.com/watch?v=u-18yAIP42k")
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles InfoLinkLabel.LinkClicked
+    Private Sub InfoLinkLabel_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles InfoLinkLabel.LinkClicked
         Process.Start("https://www.youtube.com/watch?v=u-18yAIP42k")
     End Sub
 End Class
