@@ -211,7 +211,7 @@ Public Class frmVinReader
         checkDirAndProceed(2)
     End Sub
 
-    Private Sub DoIT() Handles ComPort.DataReceived
+    Private Sub ComPort_DataReceived() Handles ComPort.DataReceived
 
         ' ReadLine blocks until the port's NewLine arrives. A leading "P" is removed before
         ' trimming. DataReceived runs on a worker thread, so the box is filled on the form's thread.
@@ -253,8 +253,8 @@ Public Class frmVinReader
             End If
             ' Tag "1" means tooltips off and "2" means on. The value is saved at close and
             ' restored here.
-            Dim MakePURCHASECODEToolStripMenuItemTag As String = GetSetting(AppName, "MakePURCHASECODEToolStripMenuItemTag", "MakePURCHASECODEToolStripMenuItemTag", "2")
-            If MakePURCHASECODEToolStripMenuItemTag = "1" Then
+            Dim TooltipsTag As String = GetSetting(AppName, "MakePURCHASECODEToolStripMenuItemTag", "MakePURCHASECODEToolStripMenuItemTag", "2")
+            If TooltipsTag = "1" Then
                 TooltipsHelpItem.Text = "Disable Regsitry Purchase Code Tooltips"
                 Me.HelpToolTip.Active = False
                 TooltipsHelpItem.Tag = "1"
@@ -274,11 +274,11 @@ Public Class frmVinReader
             Me.DirLabel.Text = GetSetting(AppName, "DirectorySave", "Directory", String.Empty)
 
             ' The port is opened last, so a bad stored value cannot block the earlier settings.
-            Dim GetComSetting As Integer = CInt(GetSetting(AppName, "COM", "SavePort", "0"))
-            If Not GetComSetting = 0 Then
-                OpenCOMPort(GetComSetting)
+            Dim SavedPort As Integer = CInt(GetSetting(AppName, "COM", "SavePort", "0"))
+            If Not SavedPort = 0 Then
+                OpenCOMPort(SavedPort)
 
-                Select Case GetComSetting
+                Select Case SavedPort
                     Case 1
                         Com1Item.Checked = True
                     Case 2
@@ -290,7 +290,7 @@ Public Class frmVinReader
                     Case 5
                         Com5Item.Checked = True
                     Case Else
-                        EnterCustomPortItem.Text = "Enter Custom Port to OPEN. Current custom port is " & GetComSetting & "."
+                        EnterCustomPortItem.Text = "Enter Custom Port to OPEN. Current custom port is " & SavedPort & "."
                         EnterCustomPortItem.Checked = True
                 End Select
 
