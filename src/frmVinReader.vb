@@ -39,10 +39,10 @@ Public Class frmVinReader
             If Count = 0 AndAlso Me.Browser.ReadyState = WebBrowserReadyState.Complete Then
                 StatusLabel.Text = ("Reading data from the web.....")
 
-                Dim TypOfVehicle As String = FindItem("Dt", "Vehicle Type:")
+                Dim TypeOfVehicle As String = FindItem("Dt", "Vehicle Type:")
                 Dim Year As String = FindItem("Dt", "Year:")
                 Dim Make As String = FindItem("Dt", "Make:")
-                Dim Name As String = Me.VinTextBox.Text
+                Dim Vin As String = Me.VinTextBox.Text
                 ' FindItem matches by case-insensitive substring, so "Type:" also matches "Vehicle
                 ' Type:" and "Transmission Type:". Searching backwards returns whichever matching
                 ' entry comes last in the page.
@@ -58,20 +58,20 @@ Public Class frmVinReader
 
                 ' An empty or missing "Vehicle Type:" entry is taken to mean the page holds no
                 ' decoded vehicle.
-                If Not (TypOfVehicle = Nothing Or TypOfVehicle = String.Empty) Then
+                If Not (TypeOfVehicle = Nothing Or TypeOfVehicle = String.Empty) Then
                     ' Demo runs and Count is set before the Select, so a Mode outside 1 to 4 still
                     ' counts as a demo report but makes no document.
                     Demo(False)
                     Count = 1
                     Select Case Mode
                         Case 1
-                            MakeDoc(TypOfVehicle, Year, Make, Name, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdWork")
+                            MakeDoc(TypeOfVehicle, Year, Make, Vin, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdWork")
                         Case 2
-                            MakeDoc(TypOfVehicle, Year, Make, Name, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdSafety")
+                            MakeDoc(TypeOfVehicle, Year, Make, Vin, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdSafety")
                         Case 3
-                            MakeDoc(TypOfVehicle, Year, Make, Name, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdCustom1")
+                            MakeDoc(TypeOfVehicle, Year, Make, Vin, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdCustom1")
                         Case 4
-                            MakeDoc(TypOfVehicle, Year, Make, Name, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdcustom2")
+                            MakeDoc(TypeOfVehicle, Year, Make, Vin, VehicleType, Model, EngSize, Engine, MPGH, TransmissionType, Cyl, MPGC, "cmdcustom2")
                     End Select
 
                 Else
@@ -171,25 +171,25 @@ Public Class frmVinReader
     Public Function FindItem(ByVal TagName As String, ByVal TextToSearchFor As String, Optional ByVal Forward As Boolean = False) As Object
 
         Try
-            Dim iteratorToSearch
+            Dim ElementsToSearch
             Dim I, J
             ' Document is the unmanaged DOM object, so these calls are late-bound and need Option
             ' Strict Off.
-            iteratorToSearch = Document.getElementsByTagName(TagName)
+            ElementsToSearch = Document.getElementsByTagName(TagName)
 
             If Not Forward Then
-                For I = iteratorToSearch.length - 1 To 0 Step -1
-                    If InStr(LCase(iteratorToSearch(I).innerText), LCase(TextToSearchFor)) Then
-                        FindItem = iteratorToSearch(I).nextSibling.innerhtml.ToString
+                For I = ElementsToSearch.length - 1 To 0 Step -1
+                    If InStr(LCase(ElementsToSearch(I).innerText), LCase(TextToSearchFor)) Then
+                        FindItem = ElementsToSearch(I).nextSibling.innerhtml.ToString
                         Exit For
                     Else
                         FindItem = String.Empty
                     End If
                 Next
             ElseIf Forward Then
-                For J = 0 To iteratorToSearch.length - 1
-                    If InStr(LCase(iteratorToSearch(J).innerText), LCase(TextToSearchFor)) Then
-                        FindItem = iteratorToSearch(J).nextSibling.innerhtml.ToString
+                For J = 0 To ElementsToSearch.length - 1
+                    If InStr(LCase(ElementsToSearch(J).innerText), LCase(TextToSearchFor)) Then
+                        FindItem = ElementsToSearch(J).nextSibling.innerhtml.ToString
                         Exit For
                     Else
                         FindItem = String.Empty
@@ -363,7 +363,7 @@ Public Class frmVinReader
     End Function
 
     ' Fills the button's template in Word, one placeholder a value, and saves it when SaveRadio is checked.
-    Public Sub MakeDoc(ByVal TypOfVehicle As String, ByVal Year As String, ByVal Make As String, ByVal Name As String, ByVal VehicleType As String, ByVal Model As String, ByVal EngSize As String, ByVal Engine As String, ByVal MPGH As String, ByVal TransmissionType As String, ByVal Cyl As String, ByVal MPGC As String, ByVal ButtonName As String)
+    Public Sub MakeDoc(ByVal TypeOfVehicle As String, ByVal Year As String, ByVal Make As String, ByVal Vin As String, ByVal VehicleType As String, ByVal Model As String, ByVal EngSize As String, ByVal Engine As String, ByVal MPGH As String, ByVal TransmissionType As String, ByVal Cyl As String, ByVal MPGC As String, ByVal ButtonName As String)
         Select Case LCase(ButtonName)
             Case "cmdwork"
                 TypeofDoc = "Work Order"
@@ -375,10 +375,10 @@ Public Class frmVinReader
                 TypeofDoc = "Custom Report 2"
         End Select
         DateTime = Now
-        Dim Fields(,) As String = {{"[TypeOfVehicle]", TypOfVehicle}, {"[Year]", Year}, {"[Make]", Make}, {"[VIN]", Name}, _
+        Dim Fields(,) As String = {{"[TypeOfVehicle]", TypeOfVehicle}, {"[Year]", Year}, {"[Make]", Make}, {"[VIN]", Vin}, _
             {"[VehicleType]", VehicleType}, {"[Model]", Model}, {"[EngineSize]", EngSize}, {"[Engine]", Engine}, _
             {"[HighwayMPG]", MPGH}, {"[TransmissionType]", TransmissionType}, {"[Cylinders]", Cyl}, {"[CityMPG]", MPGC}, _
-            {"[VinWithLines]", VinWithLines(Name)}, {"[Date]", DateTime.ToShortDateString}}
+            {"[VinWithLines]", VinWithLines(Vin)}, {"[Date]", DateTime.ToShortDateString}}
 
         oWord = New Word.Application
         oDoc = oWord.Documents.Open(Application.StartupPath & "\" & TypeofDoc & ".rtf")
@@ -386,7 +386,7 @@ Public Class frmVinReader
             oDoc.Content.Find.Execute(FindText:=Fields(i, 0), ReplaceWith:=Fields(i, 1), Replace:=Word.WdReplace.wdReplaceAll)
         Next
         If SaveRadio.Checked = True Then
-            oDoc.SaveAs(DirLabel.Text & "\" & Name & " " & TypeofDoc & ".rtf")
+            oDoc.SaveAs(DirLabel.Text & "\" & Vin & " " & TypeofDoc & ".rtf")
         End If
         oWord.Visible = True
         StatusLabel.Text = TypeofDoc & " created."
