@@ -37,7 +37,7 @@ Public Class frmVinReader
             ' Count gates GetData to one document per button press, because DocumentCompleted can
             ' fire more than once for a page. checkDirAndProceed resets it to 0.
             If Count = 0 AndAlso Me.Browser.ReadyState = WebBrowserReadyState.Complete Then
-                StatusLabel.Text = ("Reading data from the web.....")
+                StatusLabel.Text = "Reading data from the web....."
 
                 Dim TypeOfVehicle As String = FindItem("Dt", "Vehicle Type:")
                 Dim Year As String = FindItem("Dt", "Year:")
@@ -75,14 +75,13 @@ Public Class frmVinReader
                     End Select
 
                 Else
-                    StatusLabel.Text = ("No data retrieved")
+                    StatusLabel.Text = "No data retrieved"
                 End If
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
 
         End Try
-        Return
     End Sub
 
     Public Function ButtonPressed(ByVal ModeNum As Integer) As Integer
@@ -122,9 +121,7 @@ Public Class frmVinReader
     ''' empty string, which is why callers check the length separately.
     ''' </summary>
     Public Function isValid(ByVal str As String) As Boolean
-        Dim _Pattern As String = "^[0-9A-Z]*$"
-        Dim _Regex As New System.Text.RegularExpressions.Regex(_Pattern)
-        Return _Regex.IsMatch(str)
+        Return Regex.IsMatch(str, "^[0-9A-Z]*$")
     End Function
 
     Public Function Demo(Optional ByVal FormStart As Boolean = False) As Object
@@ -215,7 +212,7 @@ Public Class frmVinReader
 
         ' ReadLine blocks until the port's NewLine arrives. A leading "P" is removed before
         ' trimming. DataReceived runs on a worker thread, so the box is filled on the form's thread.
-        codestring = (ComPort.ReadLine)
+        codestring = ComPort.ReadLine
         Dim ScannedVin As String = Trim(Regex.Replace(codestring, "^P", String.Empty))
         BeginInvoke(New MethodInvoker(Sub() VinTextBox.Text = ScannedVin))
         codestring = String.Empty
@@ -348,8 +345,7 @@ Public Class frmVinReader
             SaveSetting(AppName, "COM", "SavePort", Port.ToString)
             Return True
         Catch ex As Exception
-            Dim ErrorMessage As String = ex.Message.ToString
-            StatusLabel.Text = "Port could not be opened" & ErrorMessage
+            StatusLabel.Text = "Port could not be opened" & ex.Message
             Return False
         End Try
 
@@ -561,7 +557,7 @@ Public Class frmVinReader
                 EnterCustomPortItem.Text = "Enter Custom Port to OPEN. Current custom port is " & CustomPort & "."
             End If
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
